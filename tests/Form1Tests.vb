@@ -1,0 +1,74 @@
+Imports System.Reflection
+
+''' <summary>
+''' Both tests drive Form1 on one thread, as the program does, so they share one class and never run
+''' side by side. They need a display: run them under xvfb-run on a screen smaller than the form.
+''' </summary>
+Public Class Form1Tests
+    ''' <summary>Makes the main form the way the program's start does, through My.Application.</summary>
+    Private Shared Function CreateMainForm() As Form
+        Dim appType = GetType(Margerite.Form1).Assembly.GetType("Margerite.My.MyApplication")
+        Dim app = Activator.CreateInstance(appType, True)
+        appType.GetMethod("OnCreateMainForm", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, Nothing)
+        Return CType(appType.GetProperty("MainForm", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(app), Form)
+    End Function
+
+    Private Shared Function Part(Of T As Control)(form As Form, name As String) As T
+        Return CType(form.Controls.Find(name, True)(0), T)
+    End Function
+
+    <Fact>
+    Public Sub StartOpensTheWindowFittedToTheScreen()
+        Dim form = CreateMainForm()
+        Dim designed = form.ClientSize
+        form.Show()
+        Try
+            Assert.IsType(Of Margerite.Form1)(form)
+            Assert.Equal("Marguerite", form.Text)
+            Assert.NotNull(form.BackgroundImage)
+            For Each name In {"PictureBox1", "PictureBox2", "PictureBox3"}
+                Assert.NotNull(Part(Of PictureBox)(form, name).Image)
+            Next
+            ' Scale resizes the client area, so that is what fits the working area and keeps its ratio.
+            Dim area = Screen.FromControl(form).WorkingArea
+            Assert.True(form.ClientSize.Height < designed.Height AndAlso form.ClientSize.Height <= area.Height,
+                        $"client area {form.ClientSize} was not shrunk from {designed} to fit {area}")
+            Assert.Equal(designed.Width / designed.Height, form.ClientSize.Width / form.ClientSize.Height, 2)
+            Dim order = form.Controls
+            Assert.Equal({"PictureBox3", "PictureBox2", "TableLayoutPanel1"},
+                         {order(0).Name, order(1).Name, order(2).Name})
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ClickPlaysEveryPhraseOnScreenAndLeavesTheVerdict()
+        Dim cycle = {"Un peu.", "Beaucoup.", "Passionnément.", "À la folie.", "Pas du tout."}
+        Dim form = CreateMainForm()
+        form.Show()
+        Try
+            Dim phrase = Part(Of TextBox)(form, "TextBox1")
+            Dim daisy = Part(Of PictureBox)(form, "PictureBox1")
+            Dim before = daisy.Image
+            ' A Forms timer only ticks while messages are pumped, so it sees what each DoEvents
+            ' lets the window paint.
+            Dim seen As New List(Of String)
+            Dim watch As New Timer With {.Interval = 50}
+            AddHandler watch.Tick, Sub()
+                                       If phrase.Text <> "" AndAlso (seen.Count = 0 OrElse seen.Last() <> phrase.Text) Then seen.Add(phrase.Text)
+                                   End Sub
+            watch.Start()
+            Part(Of Button)(form, "Button1").PerformClick()
+            Application.DoEvents()
+            watch.Stop()
+
+            Dim start = Array.IndexOf(cycle, seen(0))
+            Assert.Equal(Enumerable.Range(start, 24).Select(Function(i) cycle(i Mod 5)), seen)
+            Assert.Equal(seen.Last(), phrase.Text)
+            Assert.NotSame(before, daisy.Image)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+End Class
