@@ -202,6 +202,7 @@ Public Class Form1
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._18
             TextBox1.Text = "Un peu."
+            Application.DoEvents()
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._19
             TextBox1.Text = "Beaucoup."
