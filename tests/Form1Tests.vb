@@ -51,17 +51,13 @@ Public Class Form1Tests
             Dim phrase = Part(Of TextBox)(form, "TextBox1")
             Dim daisy = Part(Of PictureBox)(form, "PictureBox1")
             Dim before = daisy.Image
-            ' A Forms timer only ticks while messages are pumped, so it sees what each DoEvents
-            ' lets the window paint.
+            ' Each step changes the daisy, so its Paint shows which phrase the window painted beside it.
             Dim seen As New List(Of String)
-            Dim watch As New Timer With {.Interval = 50}
-            AddHandler watch.Tick, Sub()
-                                       If phrase.Text <> "" AndAlso (seen.Count = 0 OrElse seen.Last() <> phrase.Text) Then seen.Add(phrase.Text)
-                                   End Sub
-            watch.Start()
+            AddHandler daisy.Paint, Sub()
+                                        If phrase.Text <> "" AndAlso (seen.Count = 0 OrElse seen.Last() <> phrase.Text) Then seen.Add(phrase.Text)
+                                    End Sub
             Part(Of Button)(form, "Button1").PerformClick()
             Application.DoEvents()
-            watch.Stop()
 
             Dim start = Array.IndexOf(cycle, seen(0))
             Assert.Equal(Enumerable.Range(start, 24).Select(Function(i) cycle(i Mod 5)), seen)
