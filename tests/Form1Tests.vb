@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Both tests drive Form1 on one thread, as the program does, so they share one class and never run
 ''' side by side. They need a display: run them under xvfb-run on a screen smaller than the form.
