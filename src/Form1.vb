@@ -3,11 +3,18 @@
 ''' TableLayoutPanel1, and two picture boxes float above it.
 ''' </summary>
 Public Class Form1
+    ''' <summary>True while Button1_Click plays a round.</summary>
+    Private roundRunning As Boolean
+
     ''' <summary>
-    ''' This runs one whole round on the UI thread and returns only after the last petal. The five
-    ''' If blocks test the same value, so exactly one of them runs per click.
+    ''' This runs one whole round on the UI thread and returns only after the last petal, or as soon
+    ''' as the window is closed. The five If blocks test the same value, so exactly one of them runs
+    ''' per click.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' A click that arrives while a round is playing starts no second round.
+        If roundRunning Then Return
+        roundRunning = True
         ' Randomize reseeds Rnd from the system timer on every click, so the sequence does not
         ' repeat between clicks or between runs of the program.
         Randomize()
@@ -34,98 +41,122 @@ Public Class Form1
             TextBox1.Text = "Un peu."
             ' Wait blocks the UI thread, so DoEvents must run before it. Without it the new image
             ' and text would not paint until the whole sequence ended. DoEvents also handles
-            ' queued input, so clicking Button1 during the sequence starts this handler again
-            ' inside the running one.
+            ' queued input: a click on Button1 returns at once through roundRunning, and closing
+            ' the window disposes the form, which ends the round at the next IsDisposed check.
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             Application.DoEvents()
+            If IsDisposed Then Return
             PictureBox1.Image = My.Resources._3
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._4
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._5
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._6
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._7
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._8
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._9
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._10
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._11
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._12
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._13
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._14
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._15
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._16
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._17
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._18
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._19
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._20
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._21
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._22
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._23
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._24
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._25
             ' The last text set is the verdict, and it stays in TextBox1 until the next click.
@@ -139,94 +170,117 @@ Public Class Form1
             PictureBox1.Image = My.Resources._2
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._3
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._4
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._5
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._6
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._7
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._8
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._9
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._10
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._11
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._12
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._13
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._14
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._15
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._16
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._17
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._18
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._19
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._20
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._21
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._22
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._23
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._24
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._25
             TextBox1.Text = "Passionnément."
@@ -239,94 +293,117 @@ Public Class Form1
             PictureBox1.Image = My.Resources._2
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._3
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._4
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._5
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._6
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._7
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._8
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._9
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._10
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._11
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._12
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._13
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._14
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._15
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._16
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._17
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._18
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._19
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._20
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._21
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._22
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._23
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._24
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._25
             TextBox1.Text = "Pas du tout."
@@ -339,94 +416,117 @@ Public Class Form1
             PictureBox1.Image = My.Resources._2
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._3
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._4
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._5
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._6
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._7
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._8
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._9
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._10
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._11
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._12
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._13
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._14
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._15
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._16
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._17
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._18
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._19
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._20
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._21
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._22
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._23
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._24
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._25
             TextBox1.Text = "Un peu."
@@ -439,98 +539,122 @@ Public Class Form1
             PictureBox1.Image = My.Resources._2
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._3
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._4
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._5
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._6
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._7
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._8
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._9
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._10
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._11
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._12
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._13
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._14
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._15
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._16
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._17
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._18
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._19
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._20
             TextBox1.Text = "Beaucoup."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._21
             TextBox1.Text = "Passionnément."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._22
             TextBox1.Text = "À la folie."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._23
             TextBox1.Text = "Pas du tout."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._24
             TextBox1.Text = "Un peu."
             Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._25
             TextBox1.Text = "Beaucoup."
         End If
+        roundRunning = False
     End Sub
 
     ''' <summary>
@@ -564,5 +688,13 @@ Public Class Form1
         ' overlap.
         PictureBox3.BringToFront()
 
+    End Sub
+
+    ''' <summary>
+    ''' A close during a round happens inside one of its DoEvents calls, where Mono loses the end of
+    ''' the program's message loop, so this ends the loop again.
+    ''' </summary>
+    Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If roundRunning Then Application.ExitThread()
     End Sub
 End Class

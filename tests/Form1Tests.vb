@@ -1,6 +1,6 @@
 ''' <summary>
-''' Both tests drive Form1 on one thread, as the program does, so they share one class and never run
-''' side by side. They need a display: run them under xvfb-run on a screen smaller than the form.
+''' The tests drive Form1 on one thread each, as the program does, so they share one class and never
+''' run side by side. They need a display: run them under xvfb-run on a screen smaller than the form.
 ''' </summary>
 Public Class Form1Tests
     ''' <summary>Makes the main form the way the program's start does, through My.Application.</summary>
@@ -54,7 +54,15 @@ Public Class Form1Tests
             AddHandler daisy.Paint, Sub()
                                         If phrase.Text <> "" AndAlso (seen.Count = 0 OrElse seen.Last() <> phrase.Text) Then seen.Add(phrase.Text)
                                     End Sub
-            Part(Of Button)(form, "Button1").PerformClick()
+            ' A second click while the round plays must not start another round inside it.
+            Dim button = Part(Of Button)(form, "Button1")
+            Dim again As New Timer With {.Interval = 3000}
+            AddHandler again.Tick, Sub()
+                                       again.Stop()
+                                       button.PerformClick()
+                                   End Sub
+            again.Start()
+            button.PerformClick()
             Application.DoEvents()
 
             Dim start = Array.IndexOf(cycle, seen(0))
@@ -64,5 +72,36 @@ Public Class Form1Tests
         Finally
             form.Close()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub ClosingTheWindowDuringARoundEndsTheRoundAndTheProgram()
+        Dim closedAt, endedAt As TimeSpan
+        Dim clock = Stopwatch.StartNew()
+        ' The program's start runs the main form's message loop; a thread of its own lets a lost end of
+        ' that loop fail the test instead of hanging it.
+        Dim program As New Threading.Thread(
+            Sub()
+                Dim form = CreateMainForm()
+                Dim play As New Timer With {.Interval = 500}
+                AddHandler play.Tick, Sub()
+                                          play.Stop()
+                                          Part(Of Button)(form, "Button1").PerformClick()
+                                          endedAt = clock.Elapsed
+                                      End Sub
+                Dim close As New Timer With {.Interval = 2500}
+                AddHandler close.Tick, Sub()
+                                           close.Stop()
+                                           closedAt = clock.Elapsed
+                                           form.Close()
+                                       End Sub
+                play.Start()
+                close.Start()
+                Application.Run(form)
+            End Sub) With {.IsBackground = True}
+        program.SetApartmentState(Threading.ApartmentState.STA)
+        program.Start()
+        Assert.True(program.Join(15000), "the program did not end after its window was closed during a round")
+        Assert.True(endedAt - closedAt < TimeSpan.FromSeconds(1), $"the round went on {endedAt - closedAt} after the close")
     End Sub
 End Class
