@@ -34,6 +34,8 @@ Public Class Form1
             ' This resets the picture to the full flower, so a second click starts from the first
             ' image even after an earlier round ended on _25.
             PictureBox1.Image = My.Resources._1
+            Application.DoEvents()
+            If IsDisposed Then Return
             ' Each Wait holds the UI thread for 1.55 s. A branch waits 24 times, so one round
             ' takes 24 × 1.55 = 37.2 s, and the window handles no input between DoEvents calls.
             Task.Delay(1550).Wait()
@@ -166,6 +168,8 @@ Public Class Form1
         ' This branch starts at Pas du tout and ends on Passionnément.
         If (generator = 2) Then
             PictureBox1.Image = My.Resources._1
+            Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._2
             TextBox1.Text = "Pas du tout."
@@ -289,6 +293,8 @@ Public Class Form1
         ' This branch starts at Beaucoup and ends on Pas du tout.
         If (generator = 3) Then
             PictureBox1.Image = My.Resources._1
+            Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._2
             TextBox1.Text = "Beaucoup."
@@ -412,6 +418,8 @@ Public Class Form1
         ' This branch starts at Passionnément and ends on Un peu.
         If (generator = 4) Then
             PictureBox1.Image = My.Resources._1
+            Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._2
             TextBox1.Text = "Passionnément."
@@ -535,6 +543,8 @@ Public Class Form1
         ' This branch starts at À la folie and ends on Beaucoup.
         If (generator = 5) Then
             PictureBox1.Image = My.Resources._1
+            Application.DoEvents()
+            If IsDisposed Then Return
             Task.Delay(1550).Wait()
             PictureBox1.Image = My.Resources._2
             TextBox1.Text = "À la folie."
