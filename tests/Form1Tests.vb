@@ -102,6 +102,7 @@ Public Class Form1Tests
         program.SetApartmentState(Threading.ApartmentState.STA)
         program.Start()
         Assert.True(program.Join(15000), "the program did not end after its window was closed during a round")
-        Assert.True(endedAt - closedAt < TimeSpan.FromSeconds(1), $"the round went on {endedAt - closedAt} after the close")
+        Assert.True(closedAt > TimeSpan.Zero AndAlso endedAt > closedAt AndAlso endedAt - closedAt < TimeSpan.FromSeconds(1),
+                    $"the window closed at {closedAt} and the round ended at {endedAt}")
     End Sub
 End Class
